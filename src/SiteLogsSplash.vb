@@ -13,9 +13,10 @@ Public NotInheritable Class SiteLogsSplash
     End Sub
 
     Private Sub SiteLogsSplash_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
-        ' Refresh paints the form before the loop blocks the UI thread for about 3.05 s (100 × 30
+        ' Refresh and DoEvents paint the form before the loop blocks the UI thread for about 3.05 s (100 × 30
         ' ms + 50 ms). The splash timer cannot close the form until this handler returns.
         Me.Refresh()
+        Application.DoEvents()
         progressbarSplash.Value = 0
         For i As Int32 = 1 To 100
             progressbarSplash.Value = i
