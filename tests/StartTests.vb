@@ -39,7 +39,10 @@ Public Class StartTests
         Dim appSiteLogs As New Global.SiteLogs.My.MyApplication()
         GetType(Global.SiteLogs.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(appSiteLogs, {appSiteLogs, Nothing})
         Try
-            Assert.NotNull(Reflection.Assembly.Load("Ionic.Zip.Reduced").GetType("Ionic.Zip.ZipFile"))
+            Dim assemblyZip As Reflection.Assembly = Reflection.Assembly.Load("Ionic.Zip.Reduced")
+            Assert.NotNull(assemblyZip.GetType("Ionic.Zip.ZipFile"))
+            Assert.Same(assemblyZip, Reflection.Assembly.Load("Ionic.Zip.Reduced"))
+            Assert.Throws(Of IO.FileNotFoundException)(Function() Reflection.Assembly.Load("SiteLogs.Missing"))
         Finally
             RemoveHandler AppDomain.CurrentDomain.AssemblyResolve, DirectCast([Delegate].CreateDelegate(GetType(ResolveEventHandler), appSiteLogs, "CurrentDomain_AssemblyResolve"), ResolveEventHandler)
         End Try

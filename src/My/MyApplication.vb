@@ -8,7 +8,10 @@ Partial Class MyApplication
         AddHandler AppDomain.CurrentDomain.AssemblyResolve, New ResolveEventHandler(AddressOf CurrentDomain_AssemblyResolve)
     End Sub
     Private Function CurrentDomain_AssemblyResolve(ByVal sender As Object, ByVal e As ResolveEventArgs) As System.Reflection.Assembly
-        'load the Ionic.Zip.dll
+        'load the Ionic.Zip.dll, once, and for no other assembly
+        If New System.Reflection.AssemblyName(e.Name).Name <> "Ionic.Zip.Reduced" Then Return Nothing
+        Static assemblyZip As System.Reflection.Assembly
+        If assemblyZip IsNot Nothing Then Return assemblyZip
 
         ' A stream that we will load the file into
         Dim AssemblyDataStream As Stream = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("SiteLogs.Ionic.Zip.Reduced.dll")
@@ -16,8 +19,10 @@ Partial Class MyApplication
         'Load the file into the stream
         Dim AssemblyData(AssemblyDataStream.Length) As Byte
         AssemblyDataStream.Read(AssemblyData, 0, AssemblyDataStream.Length)
+        AssemblyDataStream.Close()
 
-        Return System.Reflection.Assembly.Load(AssemblyData)
+        assemblyZip = System.Reflection.Assembly.Load(AssemblyData)
+        Return assemblyZip
 
     End Function
     ''' <summary>
