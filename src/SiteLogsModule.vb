@@ -16,7 +16,7 @@ Module SiteLogsModule
     Public booleanCaseSensitive As Boolean = False
     Public booleanLicensed As Boolean = False
     Public booleanCSV As Boolean = False
-    Public int32SecondsToDisplaySplashScreen As Integer = 3000
+    Public int32MillisecondsToDisplaySplashScreen As Integer = 3000
     Public frmSplash As SiteLogsSplash
     Public splashTimer As System.Windows.Forms.Timer
 
@@ -57,7 +57,7 @@ Module SiteLogsModule
         AddHandler splashTimer.Tick, New EventHandler(AddressOf TimerTick)
         Application.DoEvents()
         ' Interval is in milliseconds, so 3000 keeps the splash up for about 3 seconds.
-        splashTimer.Interval = int32SecondsToDisplaySplashScreen
+        splashTimer.Interval = int32MillisecondsToDisplaySplashScreen
         splashTimer.Start()
         frmSplash = New SiteLogsSplash()
         frmSplash.ShowDialog()
