@@ -16,7 +16,7 @@ Public Class ChangeLogRichTextBox
     End Sub
 
 
-    Private Sub ChangeLogTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ChangeLogRichTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' Setting Rtf parses the resource; text that is not valid RTF throws

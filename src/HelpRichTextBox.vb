@@ -8,7 +8,7 @@ Public Class HelpRichTextBox
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
-    Private Sub HelpTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HelpRichTextBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A missing help resource shows a warning but leaves the window open with an empty box.
         ' Any other error shows its details and closes the window.
         Try

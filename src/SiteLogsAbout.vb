@@ -1,6 +1,6 @@
 Public NotInheritable Class SiteLogsAbout
 
-    Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SiteLogsAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set the Labels on the About Box at runtime.
         Me.LabelVersion.Text = System.String.Format("Version {0}", My.Application.Info.Version.ToString)
         Me.LabelCopyright.Text = My.Application.Info.Copyright
